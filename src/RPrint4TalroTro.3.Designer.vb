@@ -1,0 +1,4 @@
+Partial Class RPrint4TalroTro
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class
