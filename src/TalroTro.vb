@@ -271,6 +271,7 @@ Public Class TalroTro : Implements IPOPrint
       rep.cellAmount.DataBindings.Add("Text", dsPICopyDetail, "DeptClass.Dept_Products.NetAmount")
       rep.cellClassName.DataBindings.Add("Text", dsPICopyDetail, "DeptClass.Dept_Products.Class")
       rep.cellSubClassName.DataBindings.Add("Text", dsPICopyDetail, "DeptClass.Dept_Products.SubClass")
+      rep.cellDeptName.DataBindings.Add("Text", dsPICopyDetail, "DeptClass.DeptName")
       Dim xrGrpSummary As DevExpress.XtraReports.UI.XRSummary
       xrGrpSummary = New DevExpress.XtraReports.UI.XRSummary()
       xrGrpSummary.Func = DevExpress.XtraReports.UI.SummaryFunc.Sum
