@@ -70,7 +70,7 @@ Namespace Fennoren.Web.Help
             Return Convert.ToString(result)
           End Using
         End Using
-      Catch ex As DbException
+      Catch ex As Exception
         Return ex.Message
       End Try
     End Function
