@@ -24,11 +24,13 @@ Module Program
       Dim lines As DetailReportBand = depts.Bands.OfType(Of DetailReportBand)().First()
       Dim data As DataSet = CType(depts.DataSource, DataSet)
       Dim relation As String = lines.DataMember.Split("."c).Last()
+      Dim deptColumns As String() = BoundColumns(depts).ToArray()
+      Dim lineColumns As String() = BoundColumns(lines).ToArray()
       Console.WriteLine("== Departments and their lines")
       For Each dept As DataRow In data.Tables(depts.DataMember).Rows
-        Console.WriteLine(String.Join(" ", BoundColumns(depts).Select(Function(c) dept(c))))
+        Console.WriteLine(String.Join(" ", deptColumns.Select(Function(c) dept(c))))
         For Each line As DataRow In dept.GetChildRows(relation)
-          Console.WriteLine("  " & String.Join(" | ", BoundColumns(lines).Select(Function(c) line(c))))
+          Console.WriteLine("  " & String.Join(" | ", lineColumns.Select(Function(c) line(c))))
         Next
       Next
       Return 0
