@@ -76,7 +76,7 @@ Public Class PrintTests
     Dim rep As RPrint4TalroTro = Print()
 
     Assert.Equal("12 MG Road 560001." & vbCrLf & "Phone : 080-2555000", rep.lblStAddress.Text)
-    Assert.Equal("", rep.lblStTINCST.Text)
+    Assert.Equal(vbCrLf & "CST No : CST-77001", rep.lblStTINCST.Text)
     Assert.Equal("Talro & ""Tro"" <1>" & vbCrLf & "Purchase Order", rep.lblStoreName.Text)
   End Sub
 

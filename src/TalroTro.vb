@@ -170,7 +170,7 @@ Public Class TalroTro : Implements IPOPrint
       If storeNode.Attributes("TINNumber").Value <> "" Then
         stAddress.Append("TIN : " + storeNode.Attributes("TINNumber").Value)
       End If
-      If storeNode.Attributes("TINNumber").Value <> "" Then
+      If storeNode.Attributes("CSTNumber").Value <> "" Then
         stAddress.Append(vbCrLf + "CST No : " + storeNode.Attributes("CSTNumber").Value)
       End If
       rep.lblStTINCST.Text = stAddress.ToString
