@@ -1,4 +1,0 @@
-Partial Class RPrint4TalroTro
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
