@@ -43,7 +43,7 @@ Public Class TalroTro : Implements IPOPrint
     Dim strQuery As String = ""
     Dim result As String = ""
     Dim strPOCopyHeader, strPOCopyDetail As String
-    Dim dsPICopyDetail, dsPOCopyHeader As DataSet
+    Dim dsPOCopyDetail, dsPOCopyHeader As DataSet
     Dim dbl As Double = 0
     Dim dt As DataTable
     Try
@@ -79,11 +79,11 @@ Public Class TalroTro : Implements IPOPrint
 
 
       mr = New System.IO.StringReader(strPOCopyDetail)
-      dsPICopyDetail = New DataSet
-      dsPICopyDetail.ReadXml(mr)
+      dsPOCopyDetail = New DataSet
+      dsPOCopyDetail.ReadXml(mr)
       ' This rename must stay before the Fill below, so the procedure's result lands in a second
       ' table and not in "Products".
-      dsPICopyDetail.Tables(0).TableName = "Products"
+      dsPOCopyDetail.Tables(0).TableName = "Products"
 
       Cmd = Helper.GetCommand()
       Adp = Helper.GetDataAdapter()
@@ -101,9 +101,9 @@ Public Class TalroTro : Implements IPOPrint
       Adp.SelectCommand = Cmd
       ' Fill adds the procedure's result as a new table. Tables(1) is that result only while the
       ' detail XML yields exactly one table.
-      Adp.Fill(dsPICopyDetail)
+      Adp.Fill(dsPOCopyDetail)
       ' "DeptClass" is the DataMember and the first segment of every binding path below.
-      dsPICopyDetail.Tables(1).TableName = "DeptClass"
+      dsPOCopyDetail.Tables(1).TableName = "DeptClass"
       'Added for Precision
       nPrecision = Fennoren.Web.Help.Helper.GetPrecision4Reports()
 
@@ -244,10 +244,10 @@ Public Class TalroTro : Implements IPOPrint
       ' With createConstraints False, parent IDs need not be unique, and Products rows without a
       ' matching DeptClass ID do not throw. Such rows just print under no group. The binding
       ' paths below depend on the name Dept_Products.
-      dsPICopyDetail.Relations.Add("Dept_Products", dsPICopyDetail.Tables(1).Columns("ID"), dsPICopyDetail.Tables(0).Columns("ID"), False)
-      rep.DetailReport.DataSource = dsPICopyDetail
+      dsPOCopyDetail.Relations.Add("Dept_Products", dsPOCopyDetail.Tables(1).Columns("ID"), dsPOCopyDetail.Tables(0).Columns("ID"), False)
+      rep.DetailReport.DataSource = dsPOCopyDetail
       rep.DetailReport.DataMember = "DeptClass"
-      rep.DetailReport1.DataSource = dsPICopyDetail
+      rep.DetailReport1.DataSource = dsPOCopyDetail
       ' The child band walks only the Products rows related to the current DeptClass row.
       rep.DetailReport1.DataMember = "DeptClass" + ".Dept_Products"
       dt.Columns.Add(New DataColumn("SalesTaxCode", System.Type.GetType("System.String")))
@@ -256,36 +256,36 @@ Public Class TalroTro : Implements IPOPrint
       dt.Columns.Add(New DataColumn("Vat", System.Type.GetType("System.Decimal")))
       ' Every binding path goes through the relation, so each cell shows the current child row
       ' of its group.
-      rep.cellProductCode.DataBindings.Add("Text", dsPICopyDetail, "DeptClass.Dept_Products.ProductCode")
-      rep.cellEANCode.DataBindings.Add("Text", dsPICopyDetail, "DeptClass.Dept_Products.EANCode")
-      rep.cellStyleNo.DataBindings.Add("Text", dsPICopyDetail, "DeptClass.Dept_Products.AlternateProductCodes")
-      rep.cellProductName.DataBindings.Add("Text", dsPICopyDetail, "DeptClass.Dept_Products.ProductName")
-      rep.cellLabel.DataBindings.Add("Text", dsPICopyDetail, "DeptClass.Dept_Products.ToonLabel")
-      rep.cellGender.DataBindings.Add("Text", dsPICopyDetail, "DeptClass.Dept_Products.Gender")
-      rep.cellSize.DataBindings.Add("Text", dsPICopyDetail, "DeptClass.Dept_Products.Size")
-      rep.cellColor.DataBindings.Add("Text", dsPICopyDetail, "DeptClass.Dept_Products.Color")
-      rep.cellSeason.DataBindings.Add("Text", dsPICopyDetail, "DeptClass.Dept_Products.Season")
-      rep.cellUnitPrice.DataBindings.Add("Text", dsPICopyDetail, "DeptClass.Dept_Products.PurchasePrice")
-      rep.cellQty.DataBindings.Add("Text", dsPICopyDetail, "DeptClass.Dept_Products.StockOrdered")
-      rep.cellTaxAmt.DataBindings.Add("Text", dsPICopyDetail, "DeptClass.Dept_Products.Vat")
-      rep.cellAmount.DataBindings.Add("Text", dsPICopyDetail, "DeptClass.Dept_Products.NetAmount")
-      rep.cellClassName.DataBindings.Add("Text", dsPICopyDetail, "DeptClass.Dept_Products.Class")
-      rep.cellSubClassName.DataBindings.Add("Text", dsPICopyDetail, "DeptClass.Dept_Products.SubClass")
-      rep.cellDeptName.DataBindings.Add("Text", dsPICopyDetail, "DeptClass.DeptName")
+      rep.cellProductCode.DataBindings.Add("Text", dsPOCopyDetail, "DeptClass.Dept_Products.ProductCode")
+      rep.cellEANCode.DataBindings.Add("Text", dsPOCopyDetail, "DeptClass.Dept_Products.EANCode")
+      rep.cellStyleNo.DataBindings.Add("Text", dsPOCopyDetail, "DeptClass.Dept_Products.AlternateProductCodes")
+      rep.cellProductName.DataBindings.Add("Text", dsPOCopyDetail, "DeptClass.Dept_Products.ProductName")
+      rep.cellLabel.DataBindings.Add("Text", dsPOCopyDetail, "DeptClass.Dept_Products.ToonLabel")
+      rep.cellGender.DataBindings.Add("Text", dsPOCopyDetail, "DeptClass.Dept_Products.Gender")
+      rep.cellSize.DataBindings.Add("Text", dsPOCopyDetail, "DeptClass.Dept_Products.Size")
+      rep.cellColor.DataBindings.Add("Text", dsPOCopyDetail, "DeptClass.Dept_Products.Color")
+      rep.cellSeason.DataBindings.Add("Text", dsPOCopyDetail, "DeptClass.Dept_Products.Season")
+      rep.cellUnitPrice.DataBindings.Add("Text", dsPOCopyDetail, "DeptClass.Dept_Products.PurchasePrice")
+      rep.cellQty.DataBindings.Add("Text", dsPOCopyDetail, "DeptClass.Dept_Products.StockOrdered")
+      rep.cellTaxAmt.DataBindings.Add("Text", dsPOCopyDetail, "DeptClass.Dept_Products.Vat")
+      rep.cellAmount.DataBindings.Add("Text", dsPOCopyDetail, "DeptClass.Dept_Products.NetAmount")
+      rep.cellClassName.DataBindings.Add("Text", dsPOCopyDetail, "DeptClass.Dept_Products.Class")
+      rep.cellSubClassName.DataBindings.Add("Text", dsPOCopyDetail, "DeptClass.Dept_Products.SubClass")
+      rep.cellDeptName.DataBindings.Add("Text", dsPOCopyDetail, "DeptClass.DeptName")
       Dim xrGrpSummary As DevExpress.XtraReports.UI.XRSummary
       xrGrpSummary = New DevExpress.XtraReports.UI.XRSummary()
       xrGrpSummary.Func = DevExpress.XtraReports.UI.SummaryFunc.Sum
       ' Running Group restarts the sum for each DeptClass group.
       xrGrpSummary.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
       xrGrpSummary.FormatString = nPrecision
-      rep.cellGrQty.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", dsPICopyDetail, "DeptClass.Dept_Products.StockOrdered")})
+      rep.cellGrQty.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", dsPOCopyDetail, "DeptClass.Dept_Products.StockOrdered")})
       rep.cellGrQty.Summary = xrGrpSummary
 
       xrGrpSummary = New DevExpress.XtraReports.UI.XRSummary()
       xrGrpSummary.Func = DevExpress.XtraReports.UI.SummaryFunc.Sum
       xrGrpSummary.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
       xrGrpSummary.FormatString = nPrecision
-      rep.cellGrTax.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", dsPICopyDetail, "DeptClass.Dept_Products.VAT")})
+      rep.cellGrTax.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", dsPOCopyDetail, "DeptClass.Dept_Products.VAT")})
       rep.cellGrTax.Summary = xrGrpSummary
 
 
@@ -293,7 +293,7 @@ Public Class TalroTro : Implements IPOPrint
       xrGrpSummary.Func = DevExpress.XtraReports.UI.SummaryFunc.Sum
       xrGrpSummary.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
       xrGrpSummary.FormatString = nPrecision
-      rep.cellGrAmount.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", dsPICopyDetail, "DeptClass.Dept_Products.NetAmount")})
+      rep.cellGrAmount.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", dsPOCopyDetail, "DeptClass.Dept_Products.NetAmount")})
       rep.cellGrAmount.Summary = xrGrpSummary
 
       ' Grand totals come from the header row, not from the line bindings. They show the
