@@ -40,14 +40,9 @@ Public Class TalroTro : Implements IPOPrint
   ''' not read here.
   ''' </summary>
   Public Function CreatePrint() As Object Implements IPOPrint.CreatePrint
-    Dim strQuery As String = ""
-    Dim result As String = ""
     Dim strPOCopyHeader, strPOCopyDetail As String
     Dim dsPOCopyDetail, dsPOCopyHeader As DataSet
-    Dim dbl As Double = 0
-    Dim dt As DataTable
     Try
-      dt = New DataTable
       Dim poParams As Hashtable = New Hashtable
       Dim ParamValue As Object
       ParamValue = Print_StoreCode
@@ -250,10 +245,6 @@ Public Class TalroTro : Implements IPOPrint
       rep.DetailReport1.DataSource = dsPOCopyDetail
       ' The child band walks only the Products rows related to the current DeptClass row.
       rep.DetailReport1.DataMember = "DeptClass" + ".Dept_Products"
-      dt.Columns.Add(New DataColumn("SalesTaxCode", System.Type.GetType("System.String")))
-      dt.Columns.Add(New DataColumn("VATDescription", System.Type.GetType("System.String")))
-      dt.Columns.Add(New DataColumn("NetAmount", System.Type.GetType("System.Decimal")))
-      dt.Columns.Add(New DataColumn("Vat", System.Type.GetType("System.Decimal")))
       ' Every binding path goes through the relation, so each cell shows the current child row
       ' of its group.
       rep.cellProductCode.DataBindings.Add("Text", dsPOCopyDetail, "DeptClass.Dept_Products.ProductCode")
