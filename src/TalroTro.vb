@@ -44,8 +44,6 @@ Public Class TalroTro : Implements IPOPrint
     Dim dsPOCopyDetail, dsPOCopyHeader As DataSet
     Try
       Dim poParams As Hashtable = New Hashtable
-      Dim ParamValue As Object
-      ParamValue = Print_StoreCode
       Con = Helper.GetConnection()
       ' The connection is opened only when Helper hands it back closed.
       If Con.State <> ConnectionState.Open Then
@@ -59,9 +57,7 @@ Public Class TalroTro : Implements IPOPrint
 
       poParams.Add("PODate", Print_TransactionDate)
       poParams.Add("PONumber", Print_TransactionNumber)
-      ' The store code is boxed here so the same object can also go to the store details
-      ' procedure.
-      poParams.Add("SCode", ParamValue)
+      poParams.Add("SCode", Print_StoreCode)
       poParams.Add("Status", Print_IsPending)
       poParams.Add("POSeries", Print_TransactionSeries)
       strPOCopyHeader = Fennoren.Web.Util4POPrint.POPrintHelper.GetPOCopyHeader4Print(Con, poParams, nPrecision)
@@ -109,7 +105,7 @@ Public Class TalroTro : Implements IPOPrint
       Dim xmlDoc As XmlDocument
       Dim storeNode As XmlNode
       Dim stAddress As StringBuilder = New StringBuilder
-      strXML = Fennoren.Web.Help.Helper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", ParamValue)
+      strXML = Fennoren.Web.Help.Helper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", Print_StoreCode)
       ' The helper returns either the details XML or a message text. Without the root marker,
       ' that text becomes the exception message with the procedure name appended.
       If strXML.Contains("<StoreDetails>") Then
