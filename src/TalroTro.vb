@@ -52,8 +52,6 @@ Public Class TalroTro : Implements IPOPrint
       Dim nPrecision As String
       ' This precision goes to the header and detail helpers that build the XML.
       nPrecision = Fennoren.Web.Help.Helper.GetPrecision4XtraReports(Con, False, Print_StoreCode, False, Nothing, False, Nothing)
-      Dim strFromDate As String
-      strFromDate = Format(Print_TransactionDate, "yyyy-MM-dd")
 
       poParams.Add("PODate", Print_TransactionDate)
       poParams.Add("PONumber", Print_TransactionNumber)
@@ -225,9 +223,7 @@ Public Class TalroTro : Implements IPOPrint
       stAddress.Remove(0, stAddress.Length)
 
       stAddress.Append("PO No : " + CStr(Print_TransactionNumber))
-      ' strFromDate was formatted as yyyy-MM-dd, so CDate gives back the date with no time of
-      ' day.
-      stAddress.Append(vbCrLf + "PO Date : " + Helper.GetDate(CDate(strFromDate)))
+      stAddress.Append(vbCrLf + "PO Date : " + Helper.GetDate(Print_TransactionDate.Date))
       ' Booked By is read by position as the eighth header column, so any change to the header's
       ' column order changes this value.
       stAddress.Append(vbCrLf & "Booked By : " & dsPOCopyHeader.Tables(0).Rows(0).ItemArray(7))
